@@ -167,3 +167,59 @@ End Structure
 
     End Sub
 End Structure
+
+
+''' <summary>
+''' Unit of a sensor type; none marks a group divider.
+''' </summary>
+Public Enum uT
+    none
+    metresPerSecond
+    degreesCelsius
+    ppm
+    percent
+End Enum
+
+''' <summary>
+''' One entry of the sensor type table gSensorVals
+''' </summary>
+Public Structure TypeSensorVal
+    Public name As String
+    Public nameDescription As String
+    Public unitType As uT
+End Structure
+
+''' <summary>
+''' Holds the schema that SensorSchemaType.Preserve copies in
+''' </summary>
+Public Structure TypeMySensors
+    Public SchemaValues As SensorSchemaType
+End Structure
+
+''' <summary>
+''' An item of the sensor type combo boxes: the type number and the text it shows
+''' </summary>
+Public Class TypeComboVal
+    Public index As Integer
+    Public text As String
+
+    Public Sub New(ByVal enterIndex As Integer, ByVal enterText As String)
+        index = enterIndex
+        text = enterText
+    End Sub
+
+    Public Overrides Function ToString() As String
+        Return text
+    End Function
+End Class
+
+''' <summary>
+''' One reading written as a line of the CSV file
+''' </summary>
+Public Structure TypeSolraraSensor
+    Public NameID As String
+    Public SensorType As Integer
+    Public Time As Date
+    Public Simulate As Boolean
+    Public DataTrue As Single
+End Structure
