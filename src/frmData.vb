@@ -1,0 +1,20 @@
+''' <summary>
+''' Shows a DataTable in a grid that fills the form
+''' </summary>
+Public Class frmData
+
+    ''' <summary>
+    ''' When False the grid is read-only and offers no new or deleted rows.
+    ''' </summary>
+    Public Property allowRowEdit() As Boolean
+        Get
+            Return Not DataGridView1.ReadOnly
+        End Get
+        Set(ByVal value As Boolean)
+            DataGridView1.ReadOnly = Not value
+            DataGridView1.AllowUserToAddRows = value
+            DataGridView1.AllowUserToDeleteRows = value
+        End Set
+    End Property
+
+End Class
