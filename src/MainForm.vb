@@ -70,6 +70,7 @@ Public Class MainForm
         start4.Text = My.Settings.Start4.ToString()
         start5.Text = My.Settings.Start5.ToString()
         TxtFileName.Text = My.Settings.SensorFile
+        nmInterval.Value = My.Settings.SensorTiming
 
     End Sub
 
