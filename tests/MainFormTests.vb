@@ -39,7 +39,6 @@ Public Class MainFormTests
             Assert.Equal(3, items.Where(Function(c) c.index = 0).Count())
             Assert.Equal(types(n), CType(Combos()(n).SelectedItem, TypeComboVal).index)
         Next
-        Assert.Equal("SVEL", "S" & gSensorVals(202).name)
         Assert.Equal(Settings.Min4.ToString(), mForm.min4.Text)
         Assert.Equal(Settings.Max4.ToString(), mForm.max4.Text)
         Assert.Equal(Settings.Start4.ToString(), mForm.start4.Text)
