@@ -6,10 +6,7 @@ Public Class frmData
     ''' <summary>
     ''' When False the grid is read-only and offers no new or deleted rows.
     ''' </summary>
-    Public Property allowRowEdit() As Boolean
-        Get
-            Return Not DataGridView1.ReadOnly
-        End Get
+    Public WriteOnly Property allowRowEdit() As Boolean
         Set(ByVal value As Boolean)
             DataGridView1.ReadOnly = Not value
             DataGridView1.AllowUserToAddRows = value
