@@ -343,6 +343,7 @@ Public Class MainForm
         separator = ""
         Dim extension As String
         extension = System.IO.Path.GetExtension(filename)
+        Dim astIn As IO.StreamReader = Nothing
         Try
 
             ' Only .txt (tab) and .csv (comma) set a separator.
@@ -353,14 +354,14 @@ Public Class MainForm
                     separator = ","
             End Select
 
-            Dim astIn As New IO.StreamReader(filename)
+            astIn = New IO.StreamReader(filename)
             Dim lineAsStr As String
             Dim arrayOfLine() As String
 
             'first read the headings
             lineAsStr = astIn.ReadLine
-            ' An empty file gives no line here, the error is caught and the function returns
-            ' Nothing.
+            ' An empty file gives no line here, the error is caught, the file is closed and the
+            ' function returns Nothing.
             arrayOfLine = lineAsStr.Split(separator)
 
             Dim tbl As New DataTable
@@ -392,7 +393,8 @@ Public Class MainForm
             GetTextDataAll = tbl
 
         Catch
-
+            ' Close the file so that the next timer write can replace it
+            If astIn IsNot Nothing Then astIn.Close()
             Return Nothing
 
         End Try
