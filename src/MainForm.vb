@@ -199,10 +199,10 @@ Public Class MainForm
     End Function
 
     ''' <summary>
-    ''' Row is the sensor group 1 to 5 and column the sensor number 1 to 50; index 0 is not used
-    ''' here. A group count above 50 falls outside this array.
+    ''' Row is the sensor group 1 to 5 and column the sensor number 1 to 100, the most that a
+    ''' Numbers box allows; index 0 is not used here.
     ''' </summary>
-    Public CurrentVals(5, 50) As Single
+    Public CurrentVals(5, 100) As Single
 
     Public Function GenerateSensorArray() As List(Of TypeSolraraSensor)
 

@@ -66,6 +66,10 @@ Public Class MainFormTests
         Assert.Equal("1", mForm.lblCount.Text)
         Assert.True(mForm.timerSensor.Enabled)
         Assert.Equal(CInt(mForm.nmInterval.Value) * 1000, mForm.timerSensor.Interval)
+        ' A group may have as many sensors as its Numbers box allows
+        mForm.nmSensor5.Value = mForm.nmSensor5.Maximum
+        mForm.btnStart.PerformClick()
+        Assert.Equal(1 + 1 + 1 + 1 + 2 + 100, File.ReadAllLines(mFile).Length)
     End Sub
 
     <Fact()> Public Sub TimerTick_RewritesTheFileAndCounts()
