@@ -83,13 +83,13 @@ Public Class MainForm
         My.Settings.Sensors4 = nmSensor4.Value
         My.Settings.Sensors5 = nmSensor5.Value
         My.Settings.SensorTiming = nmInterval.Value
-        ' Each of the five combo boxes needs a selected item here, since an empty SelectedItem has
-        ' no index to read. This also runs on closing.
-        My.Settings.SensorType1 = CType(cmbSensor1.SelectedItem, TypeComboVal).index
-        My.Settings.SensorType2 = CType(CmbSensor2.SelectedItem, TypeComboVal).index
-        My.Settings.SensorType3 = CType(CmbSensor3.SelectedItem, TypeComboVal).index
-        My.Settings.SensorType4 = CType(CmbSensor4.SelectedItem, TypeComboVal).index
-        My.Settings.SensorType5 = CType(CmbSensor5.SelectedItem, TypeComboVal).index
+        ' A combo box with no item picked (typed text, or a saved type that is not listed) has no
+        ' index to read, so its saved type stays. This also runs on closing.
+        If cmbSensor1.SelectedItem IsNot Nothing Then My.Settings.SensorType1 = CType(cmbSensor1.SelectedItem, TypeComboVal).index
+        If CmbSensor2.SelectedItem IsNot Nothing Then My.Settings.SensorType2 = CType(CmbSensor2.SelectedItem, TypeComboVal).index
+        If CmbSensor3.SelectedItem IsNot Nothing Then My.Settings.SensorType3 = CType(CmbSensor3.SelectedItem, TypeComboVal).index
+        If CmbSensor4.SelectedItem IsNot Nothing Then My.Settings.SensorType4 = CType(CmbSensor4.SelectedItem, TypeComboVal).index
+        If CmbSensor5.SelectedItem IsNot Nothing Then My.Settings.SensorType5 = CType(CmbSensor5.SelectedItem, TypeComboVal).index
         Dim m As String
         m = start1.Text
         ' TryParse writes 0 into the setting when the text does not parse, so a blank or

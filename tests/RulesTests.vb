@@ -45,7 +45,11 @@ Public Class RulesTests
         f.start2.Text = "7.5"
         f.nmSensor2.Value = 2
         f.CurrentVals(2, 3) = 99
+        ' A box with no item picked keeps the type saved before
+        Dim type3 As Integer = Settings.SensorType3
+        f.CmbSensor3.SelectedIndex = -1
         f.SaveSettings()
+        Assert.Equal(type3, Settings.SensorType3)
         f.Dispose()
         Assert.Equal(0!, Settings.Start1)
         Assert.Equal(0!, Settings.Min1)
