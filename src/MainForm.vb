@@ -90,39 +90,23 @@ Public Class MainForm
         If CmbSensor3.SelectedItem IsNot Nothing Then My.Settings.SensorType3 = CType(CmbSensor3.SelectedItem, TypeComboVal).index
         If CmbSensor4.SelectedItem IsNot Nothing Then My.Settings.SensorType4 = CType(CmbSensor4.SelectedItem, TypeComboVal).index
         If CmbSensor5.SelectedItem IsNot Nothing Then My.Settings.SensorType5 = CType(CmbSensor5.SelectedItem, TypeComboVal).index
-        Dim m As String
-        m = start1.Text
         ' TryParse writes 0 into the setting when the text does not parse, so a blank or
         ' non-numeric box is saved as 0, not left at its old value.
-        Single.TryParse(m, My.Settings.Start1)
-        m = start2.Text
-        Single.TryParse(m, My.Settings.Start2)
-        m = start3.Text
-        Single.TryParse(m, My.Settings.Start3)
-        m = start4.Text
-        Single.TryParse(m, My.Settings.Start4)
-        m = start5.Text
-        Single.TryParse(m, My.Settings.Start5)
-        m = min1.Text
-        Single.TryParse(m, My.Settings.Min1)
-        m = min2.Text
-        Single.TryParse(m, My.Settings.Min2)
-        m = min3.Text
-        Single.TryParse(m, My.Settings.Min3)
-        m = min4.Text
-        Single.TryParse(m, My.Settings.Min4)
-        m = min5.Text
-        Single.TryParse(m, My.Settings.Min5)
-        m = max1.Text
-        Single.TryParse(m, My.Settings.Max1)
-        m = max2.Text
-        Single.TryParse(m, My.Settings.Max2)
-        m = max3.Text
-        Single.TryParse(m, My.Settings.Max3)
-        m = max4.Text
-        Single.TryParse(m, My.Settings.Max4)
-        m = max5.Text
-        Single.TryParse(m, My.Settings.Max5)
+        Single.TryParse(start1.Text, My.Settings.Start1)
+        Single.TryParse(start2.Text, My.Settings.Start2)
+        Single.TryParse(start3.Text, My.Settings.Start3)
+        Single.TryParse(start4.Text, My.Settings.Start4)
+        Single.TryParse(start5.Text, My.Settings.Start5)
+        Single.TryParse(min1.Text, My.Settings.Min1)
+        Single.TryParse(min2.Text, My.Settings.Min2)
+        Single.TryParse(min3.Text, My.Settings.Min3)
+        Single.TryParse(min4.Text, My.Settings.Min4)
+        Single.TryParse(min5.Text, My.Settings.Min5)
+        Single.TryParse(max1.Text, My.Settings.Max1)
+        Single.TryParse(max2.Text, My.Settings.Max2)
+        Single.TryParse(max3.Text, My.Settings.Max3)
+        Single.TryParse(max4.Text, My.Settings.Max4)
+        Single.TryParse(max5.Text, My.Settings.Max5)
 
         ' Only the first N slots of each row are reset, where N is that group's count; later slots
         ' keep older values.
