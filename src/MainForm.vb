@@ -333,7 +333,7 @@ Public Class MainForm
             ' Only .txt (tab) and .csv (comma) set a separator.
             Select Case extension.ToUpperInvariant
                 Case ".TXT"
-                    separator = Chr(9)
+                    separator = vbTab
                 Case ".CSV"
                     separator = ","
             End Select
