@@ -279,7 +279,6 @@ Public Class MainForm
                 My.Computer.FileSystem.GetParentPath(ss.FileName)
         End If
         If ss.ShowDialog(Me) = DialogResult.OK Then
-            ss.FileName = ss.FileName
             TxtFileName.Text = ss.FileName
         End If
 
