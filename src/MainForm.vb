@@ -251,7 +251,7 @@ Public Class MainForm
     ''' <summary>
     ''' LoadSettings reads gSensorVals, so it runs after the two calls before it.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BuildDataValueNames()
         PopulateSensors()
         LoadSettings()
