@@ -143,7 +143,7 @@ Public Class MainForm
         i += 1
         lblCount.Text = i.ToString()
 
-        Dim gSensorArray As List(Of TypeSolraraSensor) = GenerateSensorArray()
+        Dim sensorArray As List(Of TypeSolraraSensor) = GenerateSensorArray()
 
         ' A failed write leaves the timer running; the next tick tries again.
         Try
@@ -154,7 +154,7 @@ Public Class MainForm
             ' column names from this line.
             sw.WriteLine("SensorID,Value,TimeStamp,Simulate,SensorType")
 
-            For Each sensor As TypeSolraraSensor In gSensorArray
+            For Each sensor As TypeSolraraSensor In sensorArray
                 ' Fields are joined with ", ", so after the comma split in GetTextDataAll every
                 ' value but the first keeps a leading space. The date format holds no comma, so
                 ' each line splits into exactly five fields.
